@@ -49,6 +49,7 @@ Partial Class UsrCtrl_imacros
         Me.GroupBox_imacros_options.Size = New System.Drawing.Size(530, 57)
         Me.GroupBox_imacros_options.TabIndex = 26
         Me.GroupBox_imacros_options.TabStop = False
+        Me.GroupBox_imacros_options.Visible = False
         '
         'Button_delete_imacro_profile
         '

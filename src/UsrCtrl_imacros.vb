@@ -41,7 +41,7 @@ Public Class UsrCtrl_imacros
 
             'Zuletzt benutzter Eintrag wird wieder automatisch ausgewählt.
             If Combo_Text <> "" Then
-                ' Only the address is set here; the ComboBox selection is left as it was.
+                ComboBox_list_imacros_profiles.SelectedItem = Combo_Text
                 frm_main.txt_url.Text = "imacros://run/?m=" & Combo_Text
             Else
                 ' On an empty folder this throws, the Catch ends the refresh, and the address
@@ -152,10 +152,10 @@ Public Class UsrCtrl_imacros
         Try
             ' If notepad++ cannot be started, the Catch falls back to Windows Notepad with the
             ' same file.
-            Process.Start("notepad++", imacros_path & ComboBox_list_imacros_profiles.Text)
+            Process.Start("notepad++", """" & imacros_path & ComboBox_list_imacros_profiles.Text & """")
         Catch ex As Exception
             MsgBox("Beim editieren wird die optimale Ansicht mit dem Notepad++ Editor erreicht. Der wurde nicht gefunden. Bitte ggf. noch installieren. Bis dahin wird Notepad von Windows verwendet.", vbInformation, "")
-            Process.Start("notepad.exe", imacros_path & ComboBox_list_imacros_profiles.Text)
+            Process.Start("notepad.exe", """" & imacros_path & ComboBox_list_imacros_profiles.Text & """")
         End Try
 
     End Sub

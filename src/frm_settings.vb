@@ -16,8 +16,8 @@ Public Class frm_settings
         If Not frm_main.App_Licence = "PRO" Then
             GroupBox_einstellungen_Mail_empfaenger.Enabled = False
             GroupBox_E_Mail_Konfig.Enabled = False
-            ' Free users leave here, so the mail fields stay empty, and saving then writes those
-            ' empty values over the stored mail settings.
+            ' Free users leave here, so the mail fields stay empty; save_settings then leaves the
+            ' stored mail settings as they are.
             Exit Sub
         End If
 
@@ -47,18 +47,20 @@ Public Class frm_settings
         My.Settings.CheckBox_start_with_windows = CheckBox_start_with_windows.Checked
 
         'E-Mail Einstellungen
-        My.Settings.mail_adress = txt_mail_adress.Text
-        My.Settings.E_Mail_message = TextBox_E_Mail_message.Text
+        If frm_main.App_Licence = "PRO" Then
+            My.Settings.mail_adress = txt_mail_adress.Text
+            My.Settings.E_Mail_message = TextBox_E_Mail_message.Text
 
 
-        My.Settings.SmtpServer_mail_address = SmtpServer_mail_address.Text
-        My.Settings.SmtpServer_Host = SmtpServer_Host.Text
-        ' The port is kept as text and is not checked for a number here.
-        My.Settings.SmtpServer_Port = SmtpServer_Port.Text
-        My.Settings.SmtpServer_ssl = CBool(SmtpServer_ssl.EditValue)
-        My.Settings.SmtpServer_displayname = SmtpServer_displayname.Text
-        My.Settings.SmtpServer_user = SmtpServer_user.Text
-        My.Settings.SmtpServer_password = SmtpServer_password.Text
+            My.Settings.SmtpServer_mail_address = SmtpServer_mail_address.Text
+            My.Settings.SmtpServer_Host = SmtpServer_Host.Text
+            ' The port is kept as text and is not checked for a number here.
+            My.Settings.SmtpServer_Port = SmtpServer_Port.Text
+            My.Settings.SmtpServer_ssl = CBool(SmtpServer_ssl.EditValue)
+            My.Settings.SmtpServer_displayname = SmtpServer_displayname.Text
+            My.Settings.SmtpServer_user = SmtpServer_user.Text
+            My.Settings.SmtpServer_password = SmtpServer_password.Text
+        End If
 
         'Flag für Start mit Windows setzen
         If CheckBox_start_with_windows.Checked = True Then
@@ -74,7 +76,7 @@ Public Class frm_settings
 
         ' Closing through this button is the only path that saves; other changes are dropped,
         ' except start with Windows, which is applied on every tick.
-        MyBase.Dispose()
+        Close()
     End Sub
 
     ''' <summary>
