@@ -44,8 +44,9 @@ Public Class UsrCtrl_imacros
                 ComboBox_list_imacros_profiles.SelectedItem = Combo_Text
                 frm_main.txt_url.Text = "imacros://run/?m=" & Combo_Text
             Else
-                ' On an empty folder this throws, the Catch ends the refresh, and the address
-                ' stays unchanged.
+                ' On an empty folder the address is emptied, this throws and the Catch ends the
+                ' refresh.
+                frm_main.txt_url.Text = ""
                 ComboBox_list_imacros_profiles.SelectedIndex = 0
                 frm_main.txt_url.Text = "imacros://run/?m=" & ComboBox_list_imacros_profiles.Text
             End If
@@ -96,11 +97,16 @@ Public Class UsrCtrl_imacros
             Dim encoding As System.Text.Encoding = System.Text.Encoding.GetEncoding("UTF-8")
 
             ' Append mode: an existing file of that name keeps its content and gets an empty line.
-            aWriter = New IO.StreamWriter(imacros_path & newfilename, True, encoding)
-            aWriter.WriteLine(string_data)
-            aWriter.Close()
+            ' A name that cannot be a file in the folder is refused with a message.
+            Try
+                aWriter = New IO.StreamWriter(imacros_path & newfilename, True, encoding)
+                aWriter.WriteLine(string_data)
+                aWriter.Close()
 
-            refresh_imacros_url(newfilename)
+                refresh_imacros_url(newfilename)
+            Catch ex As Exception
+                MsgBox(ex.Message)
+            End Try
 
         End If
 
@@ -108,12 +114,15 @@ Public Class UsrCtrl_imacros
         If CREATE_NEW = "DUPLICATE" Then
 
             Dim newfilename As String = InputBox("Um das aktuelle Profil zu duplizieren, bitte neuen Dateinamen angeben.", "Neues Profil erstellen", "Kopie_" & prev_combobox_text)
+            If newfilename = "" Then
+                Exit Function
+            End If
             Try
-                ' Fails if the target exists; the error is swallowed and the list is not
-                ' refreshed.
-                FileCopy(imacros_path & prev_combobox_text, imacros_path & newfilename)
+                ' Fails if the target exists; the error is shown and the list is not refreshed.
+                IO.File.Copy(imacros_path & prev_combobox_text, imacros_path & newfilename)
                 refresh_imacros_url(newfilename)
             Catch ex As Exception
+                MsgBox(ex.Message)
             End Try
         End If
 
@@ -163,11 +172,15 @@ Public Class UsrCtrl_imacros
     Private Sub Button1_Click_1(sender As Object, e As EventArgs) Handles Button1.Click
         Dim iMacros_prev_name As String = ComboBox_list_imacros_profiles.Text
         Dim newfilename As String = InputBox("Um den Dateinamen des aktuellen Profils zu umzubenennen, bitte neuen Dateinamen angeben.", "Profil umbenennen", "Kopie_" & iMacros_prev_name)
+        If newfilename = "" Then
+            Exit Sub
+        End If
         Try
             ' RenameFile takes the bare new name, not a path; the file stays in the macro folder.
             My.Computer.FileSystem.RenameFile(imacros_path & iMacros_prev_name, newfilename)
             refresh_imacros_url()
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 

@@ -49,6 +49,11 @@ Public Class MainWindowTests
         main.UsrCtrl_imacros1.Button2.PerformClick()
         Assert.Equal(3, Directory.GetFiles(Macros).Length)
         Assert.Equal("Mein_Test.iim", list.Text)
+
+        Answer("OK", "Ordner/Test", then_answer:="OK")
+        main.UsrCtrl_imacros1.Button2.PerformClick()
+        Assert.Contains("Ordner", LastMessage)
+        Assert.Equal(3, Directory.GetFiles(Macros).Length)
     End Sub
 
     <Fact>
@@ -62,6 +67,11 @@ Public Class MainWindowTests
         Assert.Equal("content of b.iim", File.ReadAllText(Path.Combine(Macros, "Kopie_b.iim")))
         Assert.Equal("Kopie_b.iim", list.Text)
         Assert.Equal("imacros://run/?m=Kopie_b.iim", main.txt_url.Text)
+
+        Answer("OK", "a.iim", then_answer:="OK")
+        main.UsrCtrl_imacros1.Button_create_new_imacros_profile.PerformClick()
+        Assert.Equal("content of a.iim", File.ReadAllText(Path.Combine(Macros, "a.iim")))
+        Assert.Contains("a.iim", LastMessage)
     End Sub
 
     <Fact>

@@ -47,13 +47,15 @@ Module Ui
     End Sub
 
     ''' <summary>
-    ''' Answers the next MsgBox or InputBox with that button, typing text into its box first.
+    ''' Answers the next MsgBox or InputBox with that button, typing text into its box first;
+    ''' then_answer answers the MsgBox that follows it.
     ''' </summary>
-    Public Sub Answer(button As String, Optional text As String = Nothing)
+    Public Sub Answer(button As String, Optional text As String = Nothing, Optional then_answer As String = Nothing)
         OnDialog(Sub(dialog)
                      Dim message As FieldInfo = dialog.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
                      If message IsNot Nothing Then LastMessage = CStr(message.GetValue(dialog))
                      If text IsNot Nothing Then dialog.Controls.OfType(Of TextBox)().Single().Text = text
+                     If then_answer IsNot Nothing Then Answer(then_answer)
                      dialog.Controls.OfType(Of Button)().Single(Function(b) b.Text = button).PerformClick()
                  End Sub)
     End Sub
