@@ -10,7 +10,7 @@ Public Class UsrCtrl_imacros
             If Not IO.Directory.Exists(imacros_path) Or imacros_path = "" Then
                 ' An empty path marks the folder as missing for change_iMacros_profile.
                 imacros_path = ""
-                Dim msg As MsgBoxResult = MsgBox("Verzeichnis für iMacros (Firefox Plugin) existiert nicht. GGf. muss das Plugin zuerst installiert werden, um dessen Funktionen zu nutzen. Weitere Infos zum Plugin auf http://imacros.net/" & Chr(13) & Chr(13) & "Wollen Sie die Seite des Plugin Anbieter jetzt besuchen?", MsgBoxStyle.YesNo)
+                Dim msg As MsgBoxResult = MsgBox("Verzeichnis für iMacros (Firefox Plugin) existiert nicht. GGf. muss das Plugin zuerst installiert werden, um dessen Funktionen zu nutzen. Weitere Infos zum Plugin auf http://imacros.net/" & vbCr & vbCr & "Wollen Sie die Seite des Plugin Anbieter jetzt besuchen?", MsgBoxStyle.YesNo)
                 If msg = MsgBoxResult.Yes Then
                     System.Diagnostics.Process.Start("http://imacros.net/")
                 End If
@@ -20,11 +20,10 @@ Public Class UsrCtrl_imacros
             End If
 
 
-            'Bei iMacros Suche wurde das Verzeichnis gefunden. Die ComboBox wird mit den Iiles aufgefüllt.
+            'Bei iMacros Suche wurde das Verzeichnis gefunden. Die ComboBox wird mit den Files aufgefüllt.
 
             Dim myDirectory As String = imacros_path
-            ' Drops the trailing backslash except for a drive root such as "C:\", whose length is
-            ' 3.
+            ' Drops the trailing backslash except for a drive root such as "C:\", whose length is 3.
             If myDirectory.EndsWith("\") And myDirectory.Length > 3 Then
                 myDirectory = myDirectory.Substring(0, myDirectory.Length - 1)
             End If
