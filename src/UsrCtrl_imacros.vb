@@ -87,9 +87,6 @@ Public Class UsrCtrl_imacros
                 newfilename = newfilename & ".iim"
             End If
 
-            Dim iMacros_default_head As String
-            iMacros_default_head = vbLf
-
             Dim string_data As String = ""
 
             Dim aWriter As IO.StreamWriter
