@@ -58,7 +58,7 @@ Public Class UsrCtrl_imacros
     ''' <summary>
     ''' Acts on "NEW", "DUPLICATE" or "DELETE"; any other value does nothing. Returns no value.
     ''' </summary>
-    Private Function change_iMacros_profile(ByVal CREATE_NEW As String)
+    Private Function change_iMacros_profile(ByVal action As String)
         ' Read before any dialog, so the file acted on is the one selected at click time.
         Dim prev_combobox_text As String = ComboBox_list_imacros_profiles.Text
         'Neue Datei erstellen
@@ -68,12 +68,12 @@ Public Class UsrCtrl_imacros
         End If
 
         'In der ComboBox muss etwas als Profilname ausgewählt sein.
-        If CREATE_NEW = "DUPLICATE" And prev_combobox_text = "" Then
+        If action = "DUPLICATE" And prev_combobox_text = "" Then
             Exit Function
         End If
 
 
-        If CREATE_NEW = "NEW" Then
+        If action = "NEW" Then
             Dim newfilename As String = InputBox("Bitte neuen Dateinamen angeben.", "Neues Profil erstellen", "NEUES_Profil")
             ' Cancel returns "", so the check below also ends on Cancel.
             newfilename = newfilename.Replace(" ", "_")
@@ -107,7 +107,7 @@ Public Class UsrCtrl_imacros
         End If
 
         'Datei wird dupliziert
-        If CREATE_NEW = "DUPLICATE" Then
+        If action = "DUPLICATE" Then
 
             Dim newfilename As String = InputBox("Um das aktuelle Profil zu duplizieren, bitte neuen Dateinamen angeben.", "Neues Profil erstellen", "Kopie_" & prev_combobox_text)
             If newfilename = "" Then
@@ -122,7 +122,7 @@ Public Class UsrCtrl_imacros
             End Try
         End If
 
-        If CREATE_NEW = "DELETE" Then
+        If action = "DELETE" Then
 
             Try
                 Dim delete_sicher As MsgBoxResult = MsgBox("Datei " & imacros_path & prev_combobox_text & " wirklich löschen???", MsgBoxStyle.YesNo, "Löschen des aktuellen iMacro Profils")
